@@ -104,14 +104,14 @@ Module TdsServer
     ' LOGIN7: opens the catalog that the login names and returns it, or Nothing with error 4060.
     Private Function Login(message As Byte(), reply As BinaryWriter) As DataSet
         Dim catalog = Encoding.Unicode.GetString(message, BitConverter.ToUInt16(message, 68), 2 * BitConverter.ToUInt16(message, 70))
-        Dim file = Path.Combine(dataFolder, catalog & ".xml")
-        If Not IO.File.Exists(file) Then
+        Dim catalogFile = Path.Combine(dataFolder, catalog & ".xml")
+        If Not File.Exists(catalogFile) Then
             WriteError(reply, 4060, 1, 11, "Cannot open database """ & catalog & """ requested by the login. The login failed.")
             WriteDone(reply, &HFD, 2, 0)
             Return Nothing
         End If
         Dim database As New DataSet()
-        database.ReadXml(file)
+        database.ReadXml(catalogFile)
         WriteToken(reply, &HAD, Sub(w)
                                     w.Write(CByte(1))
                                     w.Write(New Byte() {&H74, 0, 0, 4})
