@@ -20,9 +20,9 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
 fi
 case "${1:-}" in
   test)
-    packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+    nuget=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
     status=0
-    xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Debug/net48/Tests.dll -parallel none || status=$?
+    xvfb-run -a mono "$nuget/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Debug/net48/Tests.dll -parallel none || status=$?
     [ -z "$server" ] || kill $server
     exit $status ;;
   start)
