@@ -46,22 +46,22 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewPackNo_Click(sender As Object, e As EventArgs) Handles BtnPreviewPackNo.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             Dim rpt As New PackingCard()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
-            cmd.SelectCommand.CommandText = "[UP_CSR026]"
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter.SelectCommand.CommandText = "[UP_CSR026]"
 
             ' Both values are sent as trimmed strings. A blank box sends an empty string, not
             ' NULL, and the procedure decides how the range is matched.
-            cmd.SelectCommand.Parameters.AddWithValue("@p_packNoFrom", TbxPackNoFrom.Text.Trim())
-            cmd.SelectCommand.Parameters.AddWithValue("@p_packNoTo", TbxPackNoTo.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_packNoFrom", TbxPackNoFrom.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_packNoTo", TbxPackNoTo.Text.Trim())
 
             ' Fill opens the closed connection and closes it afterwards, so no connection is held
             ' between clicks.
-            cmd.Fill(rpt.DataSet1)
+            adapter.Fill(rpt.DataSet1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -69,18 +69,18 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewMatNo_Click(sender As Object, e As EventArgs) Handles BtnPreviewMatNo.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             Dim rpt As New MCcard()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
-            cmd.SelectCommand.CommandText = "[UP_CSR030B]"
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter.SelectCommand.CommandText = "[UP_CSR030B]"
 
-            cmd.SelectCommand.Parameters.AddWithValue("@p_matNoFrom", TbxMatNoFrom.Text.Trim())
-            cmd.SelectCommand.Parameters.AddWithValue("@p_matNoTo", TbxMatNoTo.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_matNoFrom", TbxMatNoFrom.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_matNoTo", TbxMatNoTo.Text.Trim())
 
-            cmd.Fill(rpt.DataTable1)
+            adapter.Fill(rpt.DataTable1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -88,18 +88,18 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewPackNo2_Click(sender As Object, e As EventArgs) Handles BtnPreviewPackNo2.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             Dim rpt As New PackingCard()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
             ' Filters by one ST area instead of a pack number range.
-            cmd.SelectCommand.CommandText = "[UP_CSR026_STAREA]"
+            adapter.SelectCommand.CommandText = "[UP_CSR026_STAREA]"
 
-            cmd.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxPackSTArea.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxPackSTArea.Text.Trim())
 
-            cmd.Fill(rpt.DataSet1)
+            adapter.Fill(rpt.DataSet1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -107,17 +107,17 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewMatNo2_Click(sender As Object, e As EventArgs) Handles BtnPreviewMatNo2.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             Dim rpt As New MCcard()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
-            cmd.SelectCommand.CommandText = "[UP_CSR030B_STAREA]"
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter.SelectCommand.CommandText = "[UP_CSR030B_STAREA]"
 
-            cmd.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxMatSTArea.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxMatSTArea.Text.Trim())
 
-            cmd.Fill(rpt.DataTable1)
+            adapter.Fill(rpt.DataTable1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -125,20 +125,20 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewPackNoMini_Click(sender As Object, e As EventArgs) Handles BtnPreviewPackNoMini.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             Dim rpt As New PackingCard_170x40()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
             ' Uses the same procedure and inputs as the Standard button. Only the report layout
             ' differs.
-            cmd.SelectCommand.CommandText = "[UP_CSR026]"
+            adapter.SelectCommand.CommandText = "[UP_CSR026]"
 
-            cmd.SelectCommand.Parameters.AddWithValue("@p_packNoFrom", TbxPackNoFrom.Text.Trim())
-            cmd.SelectCommand.Parameters.AddWithValue("@p_packNoTo", TbxPackNoTo.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_packNoFrom", TbxPackNoFrom.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_packNoTo", TbxPackNoTo.Text.Trim())
 
-            cmd.Fill(rpt.DataSet1)
+            adapter.Fill(rpt.DataSet1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -146,18 +146,18 @@ Public Class Form1
     End Sub
 
     Private Sub BtnPreviewPackNoMini2_Click(sender As Object, e As EventArgs) Handles BtnPreviewPackNoMini2.Click
-        Dim cmd As SqlDataAdapter
+        Dim adapter As SqlDataAdapter
         Try
             ' Same query as the Standard ST area button, printed on the small layout.
             Dim rpt As New PackingCard_170x40()
-            cmd = New SqlDataAdapter()
-            cmd.SelectCommand = sqlconn.CreateCommand()
-            cmd.SelectCommand.CommandType = CommandType.StoredProcedure
-            cmd.SelectCommand.CommandText = "[UP_CSR026_STAREA]"
+            adapter = New SqlDataAdapter()
+            adapter.SelectCommand = sqlconn.CreateCommand()
+            adapter.SelectCommand.CommandType = CommandType.StoredProcedure
+            adapter.SelectCommand.CommandText = "[UP_CSR026_STAREA]"
 
-            cmd.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxPackSTArea.Text.Trim())
+            adapter.SelectCommand.Parameters.AddWithValue("@p_STArea", TbxPackSTArea.Text.Trim())
 
-            cmd.Fill(rpt.DataSet1)
+            adapter.Fill(rpt.DataSet1)
             rpt.ShowPreview()
         Catch ex As Exception
             MsgBox(ex.Message)
