@@ -6,7 +6,6 @@ Public Class Form1
     Private Function GetSqlConnectionString() As String
         Dim server As String = ""
         Dim catalog As String = ""
-        Dim connStr As String = ""
 
         ' Index order must match the RdoBranch items in the designer. Any index outside 0 to 4
         ' leaves server and catalog empty.
@@ -29,9 +28,7 @@ Public Class Form1
 
         ' Connection Timeout limits only the time spent opening the connection, in seconds. It
         ' does not limit how long a procedure may run.
-        connStr = "Data Source=" & server & ";Initial Catalog=" & catalog & ";User ID=sa;Password=YOUR_PASSWORD;Connection Timeout=180"
-
-        Return connStr
+        Return "Data Source=" & server & ";Initial Catalog=" & catalog & ";User ID=sa;Password=YOUR_PASSWORD;Connection Timeout=180"
     End Function
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
