@@ -1,4 +1,4 @@
-' One test a job of ../shared/JOBS.md, through Form1 as the program builds it. J2-J9 need the SQL Server
+' Tests of Form1 as the program builds it, one for each thing a user does with it. All but the first need the SQL Server
 ' stand-in and the hosts entry for the five server names; the README's test command sets up both.
 Public Class Form1Tests
     Implements IDisposable
@@ -52,7 +52,7 @@ Public Class Form1Tests
     End Function
 
     <Fact>
-    Public Sub J1_StartShowsTitleTabsAndBranchesWithTheFirstSelected()
+    Public Sub StartShowsTitleTabsAndBranchesWithTheFirstSelected()
         Assert.Equal("ZALVETIA Packing Card", form.Text)
         Assert.Equal({"Packing Card", "Mother Coil Card"}, CType(Find("XtraTabControl1"), TabControl).TabPages.Cast(Of TabPage)().Select(Function(page) page.Text))
         Assert.Equal({"สำโรง", "นวนคร", "Branch", "Blanking", "Blanking2"}, CType(Find("RdoBranch"), Control).Controls.Cast(Of Control)().Select(Function(item) item.Text))
@@ -60,47 +60,47 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J2_AnotherBranchReadsItsOwnCatalog()
+    Public Sub AnotherBranchReadsItsOwnCatalog()
         Find("RdoBranch").SelectedIndex = 1
         Assert.Equal(Cards("Packing Card", "P0002 NV-001 N1", "P0003 NV-001 N1", "P0004 NV-002 N1"), Preview("BtnPreviewPackNo", "TbxPackNoFrom", "P0002", "TbxPackNoTo", "P0004"))
     End Sub
 
     <Fact>
-    Public Sub J3_StandardPackingCardsOfAPackNoRangeBothEndsIncluded()
+    Public Sub StandardPackingCardsOfAPackNoRangeBothEndsIncluded()
         Assert.Equal(Cards("Packing Card", "P0002 SR-001 A1", "P0003 SR-002 A1", "P0004 SR-002 A1"), Preview("BtnPreviewPackNo", "TbxPackNoFrom", " P0002 ", "TbxPackNoTo", "P0004"))
     End Sub
 
     <Fact>
-    Public Sub J4_SmallCoilPackingCardsOfAPackNoRangeOnA170x40Page()
+    Public Sub SmallCoilPackingCardsOfAPackNoRangeOnA170x40Page()
         Assert.Equal(Cards("Packing Card", "P0004 SR-002 A1", "P0005 SR-003 A2"), Preview("BtnPreviewPackNoMini", "TbxPackNoFrom", "P0004", "TbxPackNoTo", "P0009"))
         Assert.Equal(669, Application.OpenForms.Cast(Of Form)().Last().Controls(0).Controls(0).Width)
     End Sub
 
     <Fact>
-    Public Sub J5_StandardPackingCardsOfAnSTArea()
+    Public Sub StandardPackingCardsOfAnSTArea()
         Assert.Equal(Cards("Packing Card", "P0001 SR-001 A1", "P0002 SR-001 A1", "P0003 SR-002 A1", "P0004 SR-002 A1"), Preview("BtnPreviewPackNo2", "TbxPackSTArea", "A1"))
     End Sub
 
     <Fact>
-    Public Sub J6_SmallCoilPackingCardsOfAnSTArea()
+    Public Sub SmallCoilPackingCardsOfAnSTArea()
         Assert.Equal(Cards("Packing Card", "P0001 SR-001 A1", "P0002 SR-001 A1", "P0003 SR-002 A1", "P0004 SR-002 A1"), Preview("BtnPreviewPackNoMini2", "TbxPackSTArea", "A1"))
         Assert.Equal(669, Application.OpenForms.Cast(Of Form)().Last().Controls(0).Controls(0).Width)
     End Sub
 
     <Fact>
-    Public Sub J7_MotherCoilCardsOfAnMCNoRange()
+    Public Sub MotherCoilCardsOfAnMCNoRange()
         CType(Find("XtraTabControl1"), TabControl).SelectedIndex = 1
         Assert.Equal(Cards("Mother Coil Card", "SR-002 A1", "SR-003 A2", "SR-004 A3"), Preview("BtnPreviewMatNo", "TbxMatNoFrom", "SR-002", "TbxMatNoTo", "SR-9"))
     End Sub
 
     <Fact>
-    Public Sub J8_MotherCoilCardsOfAnSTArea()
+    Public Sub MotherCoilCardsOfAnSTArea()
         CType(Find("XtraTabControl1"), TabControl).SelectedIndex = 1
         Assert.Equal(Cards("Mother Coil Card", "SR-001 A1", "SR-002 A1"), Preview("BtnPreviewMatNo2", "TbxMatSTArea", "A1"))
     End Sub
 
     <Fact>
-    Public Sub J9_ABranchWithoutItsDatabaseShowsTheLoginError()
+    Public Sub ABranchWithoutItsDatabaseShowsTheLoginError()
         Dim catalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "SqlServer", "data", "CSMetal_BOI.xml")
         File.Move(catalog, catalog & ".away")
         Try
